@@ -290,4 +290,290 @@ Partial Public Class Form4
 
     End Sub
 
+    ''' <summary>
+    ''' Imports a sheet made by Button5 into DataGridView1: the rows go through DataGridView2, are
+    ''' checked against the lists of the CASE columns, and are added after the current row. Errors are
+    ''' written to a log on the desktop instead.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+
+        Dim dirpath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+        Dim i As Integer
+        Dim deskstop As String = System.Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        Dim fs As String = "\"
+        Dim fileName As String = "act_syslog"
+        Dim fileExt As String = ".txt"
+        Dim full As String = ""
+        Dim kensu2 As Integer
+        Dim sw1 As String = ""
+        Dim sw As String = ""
+        Dim sw2 As String = ""
+        Dim conn As OleDbConnection
+        Dim comm As OleDbCommand
+        Dim dr As OleDbDataReader
+        Dim combo0 As DataGridViewComboBoxColumn
+        Dim strm As System.IO.StreamWriter
+        Dim rowindex As Integer
+        Dim dresult As DialogResult
+
+        'データグリッドクリア
+        kensu2 = DataGridView2.RowCount
+        For i = 0 To kensu2 - 1 Step 1
+            DataGridView2.Rows.RemoveAt(0)
+        Next i
+
+        'Excelファイル取り込み
+        With OpenFileDialog1
+            .Title = "ファイルの選択"
+
+            'ファイルが存在しないときは警告
+            .CheckFileExists = True
+
+            '読み取り専用チェックボックスを表示
+            .ReadOnlyChecked = True
+            .ShowReadOnly = True
+
+            '初期表示フォルダ指定
+            .RestoreDirectory = True
+            .InitialDirectory = dirpath
+
+            'ファイルネームの初期表示名
+            .FileName = ""
+
+            'フィルタ・種別
+            .Filter = "Excel(*.xls)|*.xls"
+        End With
+        'ダイアログの表示と値の取得
+        dresult = OpenFileDialog1.ShowDialog()
+
+        If dresult = DialogResult.OK Then
+
+            '接続を文字列で定義（ヘッダー行も１行目として読む）
+            conn = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & _
+            "DATA Source=" & OpenFileDialog1.FileName & ";" & _
+            " Extended Properties='Excel 8.0;HDR=NO;IMEX=1'")
+
+            Try
+                '接続を開く
+                conn.Open()
+            Catch ex As Exception
+                MessageBox.Show("指定ファイルが使用中です。ファイルを閉じて下さい。")
+                Exit Sub
+            End Try
+
+            Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+
+            '重複時に配列番号を取得したいのと、重複チェック
+            i = 0
+            full = deskstop & fs & fileName & fileExt
+            Do Until sw1 = "1"
+                If System.IO.File.Exists(full) Then
+                    i = i + 1
+                    full = deskstop & fs & fileName & i & fileExt
+                Else
+                    sw1 = "1"
+                End If
+            Loop
+
+            strm = New System.IO.StreamWriter(full)
+            strm.WriteLine(System.DateTime.Now.ToString() & " 分岐処理Excel取込 パターンID：" & Patern_idTextBox.Text & " 出力項目：" & O_position_noTextBox.Text & ":" & O_item_nameTextBox.Text)
+            comm = conn.CreateCommand()
+            comm.CommandText = "SELECT * FROM [sheet1$]"
+
+            Try
+                dr = comm.ExecuteReader
+            Catch ex As Exception
+                sw = "1"
+                strm.WriteLine("分岐処理インポート用Ｅｘｃｅｌファイルでは有りません。")
+
+                GoTo CloseAll
+            End Try
+
+            i = 0
+
+            Do
+                If dr.Read = False Then Exit Do
+
+                If i = 0 Then
+                    ' The header must carry the eight names Button5 writes.
+                    If dr.GetString(0) = "比較項目１" _
+                     And dr.GetString(1) = "演算子" _
+                     And dr.GetString(2) = "比較項目２" _
+                     And dr.GetString(3) = "（手入力）" _
+                     And dr.GetString(4) = "計算項目１" _
+                     And dr.GetString(5) = "計算演算子" _
+                     And dr.GetString(6) = "計算（代入）項目２" _
+                     And dr.GetString(7) = "計算（手入力）" Then
+                    Else
+                        sw = "1"
+                        strm.WriteLine("分岐処理インポート用Ｅｘｃｅｌファイルでは有りません。ヘッダーフォーマットエラー")
+                        Exit Do
+                    End If
+                Else
+                    ' Reader row i goes to DataGridView2 row i - 1; empty or non-text cells become "".
+                    DataGridView2.Rows.Add()
+                    For k As Integer = 0 To 7 Step 1
+                        Try
+                            DataGridView2.Item(k, i - 1).Value = dr.GetString(k)
+                        Catch ex As Exception
+                            DataGridView2.Item(k, i - 1).Value = ""
+                        End Try
+                    Next k
+                End If
+
+                i = i + 1
+            Loop
+
+            If i <= 1 Then
+                strm.WriteLine("処理対象データが有りません。")
+                sw = "1"
+            Else
+
+                kensu2 = DataGridView2.RowCount
+
+                ' Sheet columns 0 to 7 are grid columns 2 to 9, as Button5 writes them. Listed
+                ' values must match an entry of the grid's combo columns exactly; the other rules
+                ' are applied by Button2 on save.
+                For i = 0 To kensu2 - 1 Step 1
+
+                    If DataGridView2.Item(0, i).Value <> "" Then
+                        combo0 = DataGridView1.Columns(2)
+                        If combo0.Items.Contains(DataGridView2.Item(0, i).Value) = False Then
+                            strm.WriteLine("比較項目１の項目フォーマットエラー（" & i + 1 & "行目）です。")
+                            sw = "1"
+                        End If
+                    Else
+                        strm.WriteLine("比較項目１の必須エラー（" & i + 1 & "行目）です。")
+                        sw = "1"
+                    End If
+
+                    If DataGridView2.Item(1, i).Value <> "" Then
+                        combo0 = DataGridView1.Columns(3)
+                        If combo0.Items.Contains(DataGridView2.Item(1, i).Value) = False Then
+                            strm.WriteLine("演算子の項目フォーマットエラー（" & i + 1 & "行目）です。")
+                            sw = "1"
+                        End If
+                    Else
+                        strm.WriteLine("演算子の必須エラー（" & i + 1 & "行目）です。")
+                        sw = "1"
+                    End If
+
+                    If DataGridView2.Item(2, i).Value <> "" Then
+                        combo0 = DataGridView1.Columns(4)
+                        If combo0.Items.Contains(DataGridView2.Item(2, i).Value) = False Then
+                            strm.WriteLine("比較項目２の項目フォーマットエラー（" & i + 1 & "行目）です。")
+                            sw = "1"
+                        Else
+                            If DataGridView2.Item(3, i).Value <> "" Then
+                                strm.WriteLine("（手入力）と比較項目２の両設定エラー（" & i + 1 & "行目）です。")
+                                sw = "1"
+                            End If
+                        End If
+                    Else
+                        If DataGridView2.Item(3, i).Value = "" Then
+                            strm.WriteLine("（手入力）と比較項目２の両未設定エラー（" & i + 1 & "行目）です。")
+                            sw = "1"
+                        End If
+                    End If
+
+                    ' 計算項目１ may stay empty (with ＝ or Ｃ＋); Button2 decides when it is needed.
+                    If DataGridView2.Item(4, i).Value <> "" Then
+                        combo0 = DataGridView1.Columns(6)
+                        If combo0.Items.Contains(DataGridView2.Item(4, i).Value) = False Then
+                            strm.WriteLine("計算項目１の項目フォーマットエラー（" & i + 1 & "行目）です。")
+                            sw = "1"
+                        End If
+                    End If
+
+                    If DataGridView2.Item(5, i).Value <> "" Then
+                        combo0 = DataGridView1.Columns(7)
+                        If combo0.Items.Contains(DataGridView2.Item(5, i).Value) = False Then
+                            strm.WriteLine("計算演算子の項目フォーマットエラー（" & i + 1 & "行目）です。")
+                            sw = "1"
+                        End If
+                    Else
+                        strm.WriteLine("計算演算子の必須エラー（" & i + 1 & "行目）です。")
+                        sw = "1"
+                    End If
+
+                    If DataGridView2.Item(6, i).Value <> "" Then
+                        combo0 = DataGridView1.Columns(8)
+                        If combo0.Items.Contains(DataGridView2.Item(6, i).Value) = False Then
+                            strm.WriteLine("計算（代入）項目２の項目フォーマットエラー（" & i + 1 & "行目）です。")
+                            sw = "1"
+                        Else
+                            If DataGridView2.Item(7, i).Value <> "" Then
+                                strm.WriteLine("計算（手入力）と計算（代入）項目２の両設定エラー（" & i + 1 & "行目）です。")
+                                sw = "1"
+                            End If
+                        End If
+                    Else
+                        If DataGridView2.Item(7, i).Value = "" Then
+                            strm.WriteLine("計算（手入力）と計算（代入）項目２の両未設定エラー（" & i + 1 & "行目）です。")
+                            sw = "1"
+                        End If
+                    End If
+                Next i
+            End If
+
+CloseAll:
+            '接続を閉じる
+            conn.Close()
+            strm.Close()
+
+            ' sw2 is "1" when row 0 has no 比較項目１ yet, e.g. the blank row added by Load.
+            If IsDBNull(DataGridView1.Item(2, 0).Value) = True Then
+                sw2 = "1"
+            Else
+                If DataGridView1.Item(2, 0).Value = "" Then
+                    sw2 = "1"
+                End If
+            End If
+
+            'エラーが無かったらデータグリッドにデータセット、有った場合LOGを残す
+            Select Case sw
+                Case ""
+                    Dim y As Integer
+                    System.IO.File.Delete(full)
+                    rowindex = DataGridView1.CurrentCell.RowIndex
+                    y = 0
+                    ' An empty row 0 with the cursor on it takes the first imported row; the
+                    ' others are inserted after the current row.
+                    For i = 0 To kensu2 - 1 Step 1
+
+                        '処理項目が空白の時に行追加しないように
+                        If (i = 0) And (rowindex = 0) And (sw2 = "1") Then
+                            y = 0
+                        Else
+                            If sw2 = "1" Then
+                                y = y + 1
+                            Else
+                                y = rowindex + i + 1
+                            End If
+                            DataGridView1.Rows.Insert(y)
+                        End If
+                        DataGridView1.Item(0, y).Value = "分岐処理（ＣＡＳＥ）"
+                        DataGridView1.Item(2, y).Value = DataGridView2.Item(0, i).Value
+                        DataGridView1.Item(3, y).Value = DataGridView2.Item(1, i).Value
+                        DataGridView1.Item(4, y).Value = DataGridView2.Item(2, i).Value
+                        DataGridView1.Item(5, y).Value = DataGridView2.Item(3, i).Value
+                        DataGridView1.Item(6, y).Value = DataGridView2.Item(4, i).Value
+                        DataGridView1.Item(7, y).Value = DataGridView2.Item(5, i).Value
+                        DataGridView1.Item(8, y).Value = DataGridView2.Item(6, i).Value
+                        DataGridView1.Item(9, y).Value = DataGridView2.Item(7, i).Value
+
+                    Next i
+                    DataGridView1.Columns(0).ReadOnly = True
+
+                    '最上段行に表示
+                    DataGridView1.FirstDisplayedScrollingColumnIndex = 0
+                    MessageBox.Show("Ｅｘｃｅｌファイルの取込が完了しました。")
+                Case Else
+                    MessageBox.Show("Ｅｘｃｅｌファイルにエラーが有ります。デスクトップのＬＯＧファイルをご確認下さい。")
+            End Select
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+
+        End If
+    End Sub
+
 End Class

@@ -131,9 +131,10 @@ Public Class Form10
 		'レコードタイプ
 		Kick_tblBindingSource.AddNew()
 
-		' AddNew has made the new row current, so the hidden grid's current row is the one being
-		' filled.
-		row_cnt = Kick_tblDataGridView.CurrentCell.RowIndex
+		' The new row is the last one. Making it current lets EndEdit below commit it, and the
+		' hidden grid has no current cell to take its index from.
+		Kick_tblBindingSource.Position = Kick_tblBindingSource.Count - 1
+		row_cnt = Kick_tblBindingSource.Position
 
 		'パターンIＤ
 		Kick_tblDataGridView.Item(0, row_cnt).Value = Me.Patern_idTextBox.Text

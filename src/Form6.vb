@@ -118,7 +118,7 @@ Partial Public Class Form6
         fs.Close()
 
         '文字コード判定
-        sc = GetCode(b_Bytes)
+        sc = form1.GetCode(b_Bytes)
         ifs = New StreamReader(OpenFileDialog1.FileName, sc)
         '開始行位置 - 1
         data_start = CInt(Trim(Data_posisionTextBox.Text)) - 1
@@ -795,6 +795,148 @@ Partial Public Class Form6
             Form5.Show()
             CheckBox2.Checked = True
             Me.Close()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Loads the pattern whose ID the caller put into Patern_idTextBox (Form7's 変換, or the start
+    ''' with a pattern ID). With CheckBox1 checked it runs unattended: bchchk checks the files
+    ''' registered in kick_tbl, "0 0 0" converts, anything else sets exit code 1.
+    ''' </summary>
+    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Dim ptrn_id As String
+
+        '呼出し元から渡されたパターンＩＤ
+        ptrn_id = Trim(Patern_idTextBox.Text)
+
+        '該当パターンのデータのみ読み込み
+        Patern_tblTableAdapter.FillBy(Me.ActconvertDataSet.patern_tbl, ptrn_id)
+        Icnv_tblTableAdapter.FillBy(Me.ActconvertDataSet.icnv_tbl, ptrn_id)
+        Ocnv_tblTableAdapter.FillBy(Me.ActconvertDataSet.ocnv_tbl, ptrn_id)
+        Ocnv_cva_tblTableAdapter.FillBy(Me.ActconvertDataSet.ocnv_cva_tbl, ptrn_id)
+        Ocnv_cva_edt_tblTableAdapter.FillBy(Me.ActconvertDataSet.ocnv_cva_edt_tbl, ptrn_id)
+        Jdl_tblTableAdapter.FillBy(Me.ActconvertDataSet.jdl_tbl, ptrn_id)
+        Kick_tblTableAdapter.FillBy(Me.ActconvertDataSet.kick_tbl, ptrn_id)
+
+        '印字処理テーブルは全件読み込み、該当パターン以外の行を外す
+        Pshd_tblTableAdapter.Fill(Me.ActconvertDataSet.pshd_tbl)
+        For Each prow As DataRow In Me.ActconvertDataSet.pshd_tbl.Select()
+            If Trim(prow("patern_id")) <> ptrn_id Then
+                Me.ActconvertDataSet.pshd_tbl.Rows.Remove(prow)
+            End If
+        Next
+
+        'パターンの設定値を画面にセット
+        Patern_idTextBox.Text = Trim(Patern_tblDataGridView.Item(0, 0).Value)
+        Patern_nameTextBox.Text = Patern_tblDataGridView.Item(1, 0).Value
+        Jpn_chg_flgCheckBox.Checked = Patern_tblDataGridView.Item(2, 0).Value
+        Jpn_chg_cdTextBox.Text = Convert.ToString(Patern_tblDataGridView.Item(3, 0).Value)
+        Sum_flgCheckBox.Checked = Patern_tblDataGridView.Item(4, 0).Value
+        Sepa_char_iTextBox.Text = Patern_tblDataGridView.Item(5, 0).Value
+        Sepa_char_oTextBox.Text = Convert.ToString(Patern_tblDataGridView.Item(6, 0).Value)
+        Siege_char_iTextBox.Text = Convert.ToString(Patern_tblDataGridView.Item(7, 0).Value)
+        Siege_char_oTextBox.Text = Convert.ToString(Patern_tblDataGridView.Item(8, 0).Value)
+        Patern_expTextBox.Text = Convert.ToString(Patern_tblDataGridView.Item(9, 0).Value)
+        Head_posisionTextBox.Text = Patern_tblDataGridView.Item(10, 0).Value
+        Data_posisionTextBox.Text = Patern_tblDataGridView.Item(11, 0).Value
+        'ヘッダー出力はNullの場合、出力しない
+        If Not IsDBNull(Patern_tblDataGridView.Item(12, 0).Value) Then
+            Head_outCheckBox.Checked = Patern_tblDataGridView.Item(12, 0).Value
+        End If
+
+        '即時実行（ショートカット・スケジューラからの起動）の場合は画面を出さずにコンバートする
+        If CheckBox1.Checked = True Then
+            Me.Opacity = 0    '非表示
+            Me.ShowInTaskbar = False
+            '登録ファイルのチェックが全て正常の場合のみコンバート実行
+            If bchchk() = "0 0 0" Then
+                Call Button4_Click(sender, e)
+            Else
+                Environment.ExitCode = 1
+            End If
+        End If
+
+    End Sub
+
+    '-----------------------------------------------------------
+    '入力ファイル指定ボタン箇所
+    '-----------------------------------------------------------
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+
+        With OpenFileDialog1
+            'タイトル
+            .Title = "入力ファイルの選択"
+            'ファイルが存在しない時は警告を出す
+            .CheckFileExists = True
+            '現在のディレクトリを復元するようにする
+            .RestoreDirectory = True
+
+            .InitialDirectory = ""
+            .FileName = ""
+
+            .Filter = "CSV(*.csv)|*.csv|TXT(*.txt)|*.txt|すべてのﾌｧｲﾙ(*.*)|*.*"
+
+        End With
+
+        '読込み先指定ダイアログを表示する
+        Dim dlr1 As DialogResult = OpenFileDialog1.ShowDialog()
+        If dlr1 = DialogResult.OK Then
+            Me.Label9.Text = OpenFileDialog1.FileName
+        Else
+            Me.Label9.Text = "入力ファイル名"
+        End If
+    End Sub
+
+    '-----------------------------------------------------------
+    '出力ファイル指定ボタン箇所
+    '-----------------------------------------------------------
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
+
+        With SaveFileDialog1
+            'タイトル
+            .Title = "出力ファイルの選択"
+            '存在しないファイル名も指定できるようにする
+            .CheckFileExists = False
+            '現在のディレクトリを復元しない
+            .RestoreDirectory = False
+
+            .InitialDirectory = ""
+            .FileName = ""
+
+            .Filter = "CSV(*.csv)|*.csv|TXT(*.txt)|*.txt|すべてのﾌｧｲﾙ(*.*)|*.*"
+
+        End With
+
+        '書込み先指定ダイアログを表示する
+        Dim dlr1 As DialogResult = SaveFileDialog1.ShowDialog()
+        If dlr1 = DialogResult.OK Then
+            Me.Label11.Text = SaveFileDialog1.FileName
+        Else
+            Me.Label11.Text = "出力ファイル名"
+        End If
+    End Sub
+
+    '-----------------------------------------------------------
+    '戻るボタン
+    '-----------------------------------------------------------
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        '自分を閉じる
+        Me.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' Brings Form5 back, unless Button4 already did so after the conversion (CheckBox2).
+    ''' </summary>
+    Private Sub Form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+
+        If CheckBox2.Checked = False Then
+            'メインフォームの表示
+            Form5.Close()
+            Form5.Show()
         End If
 
     End Sub
