@@ -5,6 +5,9 @@ Imports System.Data.SqlClient
 Imports System.Net.Sockets
 Imports System.Threading
 
+' The tests share the forms' global state (Application.OpenForms, the database): one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Module TestSupport
 
     Public Const Port As Integer = 14330
@@ -61,6 +64,13 @@ Public Module TestSupport
             End Using
         End Using
     End Function
+
+    ''' <summary>Deletes a pattern's rows from every table, so that a test can save it anew.</summary>
+    Public Sub DeletePattern(ByVal id As String)
+        For Each table As String In {"patern_tbl", "icnv_tbl", "ocnv_tbl", "ocnv_cal_tbl", "ocnv_cal_tbl2", "ocnv_cva_tbl", "ocnv_cva_edt_tbl", "pshd_tbl", "jdl_tbl", "kick_tbl"}
+            Sql("DELETE FROM " & table & " WHERE patern_id = @p0", id)
+        Next
+    End Sub
 
     ''' <summary>
     ''' Runs body on a new STA thread with the database started, closing every MessageBox it shows
