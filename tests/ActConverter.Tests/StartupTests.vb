@@ -17,6 +17,22 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub MenuItemsOpenTheirScreens()
+        Dim shown As String = "", settingsEnabled As Boolean
+        RunUi(Sub()
+                  Forms.main.Show()
+                  For Each item As ToolStripMenuItem In {Forms.main.ToolStripMenuItem3, Forms.main.ToolStripMenuItem4, Forms.main.ToolStripMenuItem5, Forms.main.ToolStripMenuItem6, Forms.main.ToolStripMenuItem1}
+                      item.PerformClick()
+                      Pump()
+                  Next
+                  shown = String.Join(",", From f In Application.OpenForms.Cast(Of Form)() Where f.Visible Select f.Name Order By Name)
+                  settingsEnabled = Forms.main.ToolStripMenuItem1.Enabled
+              End Sub)
+        Assert.Equal("Form13,Form19,Form20,Form5,Form7,Form9,main", shown)
+        Assert.False(settingsEnabled)
+    End Sub
+
+    <Fact>
     Public Sub NewPatternRefusesAnIdAlreadyInPaternTbl()
         Sql("DELETE FROM patern_tbl WHERE patern_id = @p0", "STARTUP1")
         Sql("INSERT INTO patern_tbl (patern_id, patern_name, jpn_chg_flg, sum_flg, sepa_char_i, head_posision, data_posision, head_out, cv_aft_job) VALUES (@p0, 'x', 0, 0, ',', 1, 2, 0, 0)", "STARTUP1")
