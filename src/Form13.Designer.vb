@@ -179,6 +179,7 @@ Partial Class Form13
         '
         'Ocnv_cal_tblDataGridView
         '
+        Me.Ocnv_cal_tblDataGridView.AllowUserToAddRows = False
         Me.Ocnv_cal_tblDataGridView.AutoGenerateColumns = False
         Me.Ocnv_cal_tblDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Ocnv_cal_tblDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})

@@ -234,7 +234,6 @@ Partial Class Form19
         Me.Column1.HeaderText = "処理選択"
         Me.Column1.Items.AddRange(New Object() {"分岐処理（ＣＡＳＥ）", "固定値代入"})
         Me.Column1.Name = "Column1"
-        Me.Column1.ReadOnly = True
         Me.Column1.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
         Me.Column1.Width = 125
         '

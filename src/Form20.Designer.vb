@@ -178,6 +178,7 @@ Partial Class Form20
         '
         'Pshd_tblDataGridView
         '
+        Me.Pshd_tblDataGridView.AllowUserToAddRows = False
         Me.Pshd_tblDataGridView.AutoGenerateColumns = False
         Me.Pshd_tblDataGridView.BackgroundColor = System.Drawing.Color.PaleTurquoise
         Me.Pshd_tblDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

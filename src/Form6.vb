@@ -846,10 +846,8 @@ Partial Public Class Form6
             Head_outCheckBox.Checked = Patern_tblDataGridView.Item(12, 0).Value
         End If
 
-        '即時実行（ショートカット・スケジューラからの起動）の場合は画面を出さずにコンバートする
+        '即時実行（ショートカット・スケジューラからの起動）の場合は登録ファイルでコンバートする
         If CheckBox1.Checked = True Then
-            Me.Opacity = 0    '非表示
-            Me.ShowInTaskbar = False
             '登録ファイルのチェックが全て正常の場合のみコンバート実行
             If bchchk() = "0 0 0" Then
                 Call Button4_Click(sender, e)

@@ -40,10 +40,10 @@ Public Class Form7
         'データ行数分の処理
         For i = 0 To rowcount - 1
 
-            'ツールチップテキストに説明をコピー
-            DataGridView1.Item(0, i).ToolTipText = DataGridView1.Item(9, i).Value
+            'ツールチップテキストに説明をコピー（説明がNullの場合は空白）
+            DataGridView1.Item(0, i).ToolTipText = Convert.ToString(DataGridView1.Item(9, i).Value)
 
-            DataGridView1.Item(1, i).ToolTipText = DataGridView1.Item(9, i).Value
+            DataGridView1.Item(1, i).ToolTipText = Convert.ToString(DataGridView1.Item(9, i).Value)
 
         Next i
 

@@ -48,12 +48,13 @@ Public Class Form9
         For i = 0 To rowcount - 1
 
             'ツールチップテキストに説明をコピー
-            Patern_tblDataGridView.Item(0, i).ToolTipText = Patern_tblDataGridView.Item(9, i).Value
+            ' A pattern without a description (NULL) gets an empty tooltip.
+            Patern_tblDataGridView.Item(0, i).ToolTipText = "" & Patern_tblDataGridView.Item(9, i).Value
 
             ' Column indexes follow the designer column order: 0 is patern_id, 9 is the hidden
             ' patern_exp, and 13 to 16 are the button columns. Reordering the columns breaks these
             ' indexes.
-            Patern_tblDataGridView.Item(1, i).ToolTipText = Patern_tblDataGridView.Item(9, i).Value
+            Patern_tblDataGridView.Item(1, i).ToolTipText = "" & Patern_tblDataGridView.Item(9, i).Value
 
             '入力パターン名と出力パターン名の登録が出来てるかをチェックする
 

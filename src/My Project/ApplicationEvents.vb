@@ -15,6 +15,10 @@ Namespace My
                 '即時実行 パターンＩＤを渡して無人でコンバート
                 Form6.Patern_idTextBox.Text = e.CommandLine(0)
                 Form6.CheckBox1.Checked = True
+                ' Hidden before Show: changing ShowInTaskbar once the form has a handle recreates
+                ' it, which under Mono raises Load a second time.
+                Form6.Opacity = 0    '非表示
+                Form6.ShowInTaskbar = False
                 Form6.Show()
 
                 'メインフォームを出さずに終了
