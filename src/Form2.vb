@@ -53,7 +53,7 @@ Public Class Form2
                 Me.sepa_char_i_fm2.SelectedIndex = 0
             ElseIf spa = "Tab" Then
                 Me.sepa_char_i_fm2.SelectedIndex = 1
-            ElseIf spa = " " Then
+            ElseIf spa = "" Then
                 Me.sepa_char_i_fm2.SelectedIndex = 2
             End If
             Dim sig As String = Trim(CStr(table.Rows(0)(7)))

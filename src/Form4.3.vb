@@ -205,10 +205,12 @@ Partial Public Class Form4
                         DataGridView1.Columns.Add(col4)
 
                     Case Is = "分岐処理（ＣＡＳＥ）"
-                        ' Only the branch type enables these two buttons; the other types leave
-                        ' them as they are.
+                        ' Only the branch type enables these buttons (row add/delete and the Excel
+                        ' export/import, as Form19 does); the other types leave them as they are.
                         Button3.Enabled = True
                         Button4.Enabled = True
+                        Button5.Enabled = True
+                        Button6.Enabled = True
                         Dim col1 As DataGridViewComboBoxColumn
                         col1 = New DataGridViewComboBoxColumn()
                         ' The compare and assign columns list every input field. Only calculation

@@ -312,13 +312,14 @@ Partial Public Class Form6
             '一行をレコード毎の配列に格納
             '各項目をデータテーブルのレコードに追加
             oodrv = temp_tbl.NewRow()
-            ' Only comma, "Tab" and a single space are used to split the line.
+            ' Any setting other than comma or "Tab" (the space, blank once trimmed) splits on a
+            ' single space, as charrep does.
             Select Case Trim(Sepa_char_iTextBox.Text)
                 Case Chr(44)
                     row_item = input_row.Split(sepa_comma)
                 Case "Tab"
                     row_item = input_row.Split(sepa_tab)
-                Case Chr(32)
+                Case Else
                     row_item = input_row.Split(sepa_space)
             End Select
             If Jdl_tblDataGridView.RowCount <> 0 Then

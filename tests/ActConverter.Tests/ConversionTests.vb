@@ -166,4 +166,24 @@ Public Class ConversionTests
         Assert.Equal(New String() {"1 1 1", "0 2 0", "0 0 2"}, codes.ToArray())
     End Sub
 
+    <Fact>
+    Public Sub SpaceSeparatedInputIsSplitOnSpaces()
+        SeedPattern("CV6")
+        Sql("UPDATE patern_tbl SET sepa_char_i = @p1 WHERE patern_id = @p0", "CV6", " ")
+        Dim input As String = Path.Combine(Path.GetTempPath(), "cv6-in.txt")
+        File.WriteAllLines(input, {"code qty", "A1 10"})
+        Dim output As String = Path.Combine(Path.GetTempPath(), "cv6-out.csv")
+        File.Delete(output)
+        RunUi(Sub()
+                  Forms.Form6.Patern_idTextBox.Text = "CV6"
+                  Forms.Form6.Show()
+                  Forms.Form6.OpenFileDialog1.FileName = input
+                  Forms.Form6.Label9.Text = input
+                  Forms.Form6.SaveFileDialog1.FileName = output
+                  Forms.Form6.Label11.Text = output
+                  Forms.Form6.Button4.PerformClick()
+              End Sub)
+        Assert.Equal(ConvertedLines(1), File.ReadAllLines(output, Text.Encoding.UTF8))
+    End Sub
+
 End Class
