@@ -652,7 +652,6 @@ Partial Class Form3
         '
         Me.IcnvtblBindingSource.DataMember = "icnv_tbl"
         Me.IcnvtblBindingSource.DataSource = Me.ActconvertDataSet
-        Me.IcnvtblBindingSource.Sort = "i_position_no"
         '
         'ActconvertDataSet
         '

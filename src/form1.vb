@@ -16,6 +16,10 @@ Public Class form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' Under Mono, hiding or restoring the form with ShowInTaskbar recreates its handle and
+        ' raises Load again; the grid is filled once only.
+        If DataGridView1.RowCount > 0 Then Exit Sub
+
         Dim str_w_dat As String = ""                            'ワーク文字列
         Dim SplitS() As String = {" "}                          '分割文字列
         Dim Split_char() As Char = {","c}                       '分割文字
