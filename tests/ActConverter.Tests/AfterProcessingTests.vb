@@ -5,15 +5,7 @@ Public Class AfterProcessingTests
 
     <Fact>
     Public Sub ConversionAppliesTheSavedCaseAndNumberRules()
-        DeletePattern("AF1")
-        Dim pattern As New actconvertDataSetTableAdapters.patern_tblTableAdapter
-        pattern.Insert("AF1", "後処理AF1", False, "UTF-8", False, ",", ",", Nothing, Nothing, "後処理テスト", 1, 2, True, False)
-        Dim inputItems As New actconvertDataSetTableAdapters.icnv_tblTableAdapter
-        inputItems.Insert("AF1", 1, 1, "コード", False, False, Nothing, False)
-        inputItems.Insert("AF1", 2, 2, "数量", True, False, Nothing, False)
-        Dim outputItems As New actconvertDataSetTableAdapters.ocnv_tblTableAdapter
-        outputItems.Insert("AF1", 1, 1, "数量", 2)
-        outputItems.Insert("AF1", 2, 2, "コード", 1)
+        ConversionTests.SeedPattern("AF1")
         ' As Form19's Button2 saves them: 数量 numeric with one decimal place; コード is "BIG" when
         ' 数量 ≧ 15, else, for codes like A*, its last character (HCHAR, "@@" standing for a comma).
         Dim rules As New actconvertDataSetTableAdapters.ocnv_cva_edt_tblTableAdapter

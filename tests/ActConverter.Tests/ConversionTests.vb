@@ -9,9 +9,7 @@ Public Class ConversionTests
     ''' converted to UTF-8 as quantity and code with a heading line of the output names.
     ''' </summary>
     Friend Shared Sub SeedPattern(ByVal id As String)
-        For Each table As String In New String() {"patern_tbl", "icnv_tbl", "ocnv_tbl", "pshd_tbl", "kick_tbl"}
-            Sql("DELETE FROM " & table & " WHERE patern_id = @p0", id)
-        Next
+        DeletePattern(id)
         Dim pattern As New actconvertDataSetTableAdapters.patern_tblTableAdapter
         pattern.Insert(id, "変換" & id, False, "UTF-8", False, ",", ",", Nothing, Nothing, "変換テスト", 1, 2, True, False)
         Dim inputItems As New actconvertDataSetTableAdapters.icnv_tblTableAdapter
@@ -38,17 +36,6 @@ Public Class ConversionTests
         kick.Addkick_tblRow(id, input, output)
         Dim adapter As New actconvertDataSetTableAdapters.kick_tblTableAdapter
         adapter.Update(kick)
-    End Sub
-
-    Private Shared Function RowOf(ByVal grid As DataGridView, ByVal id As String) As Integer
-        Return grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(r.Cells(0).Value) = id).Index
-    End Function
-
-    ''' <summary>Clicks a grid's button cell as the user does.</summary>
-    Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
-        grid.CurrentCell = grid(col, row)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
-        Pump()
     End Sub
 
     <Fact>

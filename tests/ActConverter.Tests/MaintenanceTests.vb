@@ -1,20 +1,7 @@
 ' Maintenance screens opened from main's menu: Form9 (settings) with Form10 (file registration),
 ' Form13 (ocnv_cal_tbl), Form19 (ocnv_cva_edt_tbl) and Form20 (pshd_tbl).
-Imports System.Reflection
 
 Public Class MaintenanceTests
-
-    ''' <summary>Index of the grid row whose column 0 holds id (nchar values come padded).</summary>
-    Private Shared Function RowOf(ByVal grid As DataGridView, ByVal id As String) As Integer
-        Return grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(r.Cells(0).Value) = id).Index
-    End Function
-
-    ''' <summary>Clicks a grid cell's content (a button cell) as the user does.</summary>
-    Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
-        grid.CurrentCell = grid(col, row)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
-        Pump()
-    End Sub
 
     <Fact>
     Public Sub Form10RegistersFilesAndForm9DeletesThem()
@@ -84,7 +71,6 @@ Public Class MaintenanceTests
 
     <Fact>
     Public Sub Form19SavesAFixedValueForAnOutputPosition()
-        DeletePattern("MT19")
         ConversionTests.SeedPattern("MT19")
         RunUi(Sub()
                   Forms.main.ToolStripMenuItem5.PerformClick()

@@ -120,6 +120,18 @@ Public Module TestSupport
         End Get
     End Property
 
+    '''<summary>Index of the grid row whose column 0 holds id (nchar values come padded).</summary>
+    Public Function RowOf(ByVal grid As DataGridView, ByVal id As String) As Integer
+        Return grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(r.Cells(0).Value) = id).Index
+    End Function
+
+    '''<summary>Clicks a grid cell's content (a button cell) as the user does.</summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
+        grid.CurrentCell = grid(col, row)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
+        Pump()
+    End Sub
+
     ''' <summary>Lets the forms handle their pending events, e.g. after Show or a click.</summary>
     Public Sub Pump()
         For i As Integer = 1 To 5

@@ -1,6 +1,5 @@
 ' The pattern wizard Form5 → Form2 → form1 → Form3, with Form4 (calculated item) and Form14/Form15
 ' (post-conversion sort step) opened from Form3, and Form3's save of the whole pattern.
-Imports System.Reflection
 
 Public Class WizardTests
 
@@ -21,13 +20,6 @@ Public Class WizardTests
                                    End If
                                End Sub
         timer.Start()
-    End Sub
-
-    ''' <summary>Clicks a grid's button cell as the user does.</summary>
-    Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
-        grid.CurrentCell = grid(col, row)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
-        Pump()
     End Sub
 
     ''' <summary>Types text into a cell; moving to the next cell then validates and commits it.</summary>
@@ -72,9 +64,7 @@ Public Class WizardTests
 
     <Fact>
     Public Sub NewPatternIsSavedInAllFiveTables()
-        For Each table As String In Tables
-            Sql("DELETE FROM " & table & " WHERE patern_id = @p0", "WZ1")
-        Next
+        DeletePattern("WZ1")
         Dim messages = RunUi(Sub()
                                  Dim wizard As Form3 = OpenForm3("WZ1", False)
                                  wizard.sepa_char_o_fm3.SelectedIndex = 0
@@ -122,9 +112,7 @@ Public Class WizardTests
 
     <Fact>
     Public Sub EditingShowsTheSavedPatternAndReplacesItsRows()
-        For Each table As String In Tables
-            Sql("DELETE FROM " & table & " WHERE patern_id = @p0", "WZ2")
-        Next
+        DeletePattern("WZ2")
         Call New actconvertDataSetTableAdapters.patern_tblTableAdapter().Insert("WZ2", "訂正", False, "", False, ",", "Tab", "", "'", "", 1, 2, True, True)
         Dim inputItems As New actconvertDataSetTableAdapters.icnv_tblTableAdapter
         inputItems.Insert("WZ2", 1, 1, "code", False, False, "", False)
@@ -159,9 +147,7 @@ Public Class WizardTests
 
     <Fact>
     Public Sub OutputSeparatorAndItemNamesAreRequired()
-        For Each table As String In Tables
-            Sql("DELETE FROM " & table & " WHERE patern_id = @p0", "WZ3")
-        Next
+        DeletePattern("WZ3")
         Dim current As String = ""
         Dim messages = RunUi(Sub()
                                  Dim wizard As Form3 = OpenForm3("WZ3", False)
