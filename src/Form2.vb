@@ -309,11 +309,11 @@ Public Class Form2
                         End If
 
                         stm.Close()
-                        form1.Show()
                         ' The form is made invisible rather than closed, so FormClosing does not
                         ' run and the entries stay on the form.
                         Me.Opacity = 0
                         Me.ShowInTaskbar = False
+                        form1.Show()
                     Else
                         MessageBox.Show("入力ファイルは必須選択です")
 
@@ -322,9 +322,9 @@ Public Class Form2
                 Else
                     ' When Form5.CheckBox1 is checked the pattern was loaded from the table, so no
                     ' sample file is asked for.
-                    form1.Show()
                     Me.Opacity = 0
                     Me.ShowInTaskbar = False
+                    form1.Show()
                 End If
         End Select
     End Sub

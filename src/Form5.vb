@@ -21,9 +21,9 @@ Public Class Form5
             Patern_idTextBox.Focus()
             Exit Sub
         End If
-        Form2.Show()
         Me.Opacity = 0    '非表示
         Me.ShowInTaskbar = False
+        Form2.Show()
     End Sub
 
 End Class

@@ -521,11 +521,11 @@ Label_Exit:
                 DataGridView1.CurrentCell = DataGridView1.Rows(wselect_row).Cells(1)   'セルを選択する
                 Exit Sub
             Case ""
-                Form3.Show()
                 ' The form is made invisible rather than closed, so its grid stays filled and
                 ' FormClosing, which reopens Form2, does not run.
                 Me.Opacity = 0    '非表示
                 Me.ShowInTaskbar = False
+                Form3.Show()
                 Exit Sub
 
         End Select

@@ -80,8 +80,10 @@ Public Class ConversionTests
     End Sub
 
     Private Shared Function RunProgram(ByVal id As String) As Integer
-        ' The test folder's copy, beside its config (Assembly.Location may be xunit's shadow copy).
+        ' The test folder's copy (Assembly.Location may be xunit's shadow copy), its config's
+        ' connection setting pointed at the tests' stand-in.
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ActConverter.exe")
+        File.WriteAllText(exe & ".config", File.ReadAllText(exe & ".config").Replace("127.0.0.1,14330", "127.0.0.1," & Port))
         Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & id) With {.UseShellExecute = False})
             If Not p.WaitForExit(60000) Then
                 p.Kill()

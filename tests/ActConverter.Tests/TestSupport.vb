@@ -1,5 +1,6 @@
 ' Test support for the ActConverter tests: starts the SQL Server stand-in of stubs/ once per run
-' on a fresh database, runs each test body on its own STA thread (so the program's default form
+' on a fresh database, on a port of the tests' own that the connection setting is pointed at, and
+' stops it when the run ends; runs each test body on its own STA thread (so the program's default form
 ' instances are new for every test), and answers the program's MessageBoxes.
 Imports System.Data.SqlClient
 Imports System.Net.Sockets
@@ -10,7 +11,8 @@ Imports System.Threading
 
 Public Module TestSupport
 
-    Public Const Port As Integer = 14330
+    ''' <summary>The tests' stand-in port, apart from the 14330 of ./start.sh, so that a run never touches the user's database.</summary>
+    Public Const Port As Integer = 14331
     Private stubProcess As Process
     Private ReadOnly startLock As New Object
 
@@ -33,15 +35,20 @@ Public Module TestSupport
         End Try
     End Function
 
-    ''' <summary>Starts the stand-in on a new database unless one already listens on the port.</summary>
+    ''' <summary>
+    ''' Points the connection setting at the tests' port (under the test host Mono reads no config
+    ''' file for it) and starts the stand-in there on a new database unless one already listens.
+    ''' </summary>
     Public Sub StartDatabase()
         SyncLock startLock
+            ActConverter.My.MySettings.Default("actconvertConnectionString") = "Data Source=127.0.0.1," & Port & ";Initial Catalog=actconvert;User ID=sa;Password=actconvert;Encrypt=False"
             If stubProcess IsNot Nothing OrElse PortOpen() Then Return
             Dim root As String = RepoRoot()
             Dim db As String = Path.Combine(Path.GetTempPath(), "actconvert-tests.db")
             File.Delete(db)
             Dim exe As String = Directory.GetFiles(Path.Combine(root, "stubs", "SqlServerStub", "bin"), "SqlServerStub.exe", SearchOption.AllDirectories)(0)
             stubProcess = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & Port & " """ & db & """ """ & Path.Combine(root, "src", "actconvert.sql") & """") With {.UseShellExecute = False})
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() stubProcess.Kill()
             AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() stubProcess.Kill()
             Dim deadline As Date = Now.AddSeconds(30)
             Do Until PortOpen()
