@@ -83,7 +83,7 @@ Public Class ConversionTests
         ' The test folder's copy (Assembly.Location may be xunit's shadow copy), its config's
         ' connection setting pointed at the tests' stand-in.
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ActConverter.exe")
-        File.WriteAllText(exe & ".config", File.ReadAllText(exe & ".config").Replace("127.0.0.1,14330", "127.0.0.1," & Port))
+        File.WriteAllText(exe & ".config", ToTestPort(File.ReadAllText(exe & ".config")))
         Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & id) With {.UseShellExecute = False})
             If Not p.WaitForExit(60000) Then
                 p.Kill()

@@ -35,13 +35,18 @@ Public Module TestSupport
         End Try
     End Function
 
+    ''' <summary>The program's connection string or config text with its server 127.0.0.1,14330 moved to the tests' port.</summary>
+    Public Function ToTestPort(ByVal text As String) As String
+        Return text.Replace("127.0.0.1,14330", "127.0.0.1," & Port)
+    End Function
+
     ''' <summary>
     ''' Points the connection setting at the tests' port (under the test host Mono reads no config
     ''' file for it) and starts the stand-in there on a new database unless one already listens.
     ''' </summary>
     Public Sub StartDatabase()
         SyncLock startLock
-            ActConverter.My.MySettings.Default("actconvertConnectionString") = "Data Source=127.0.0.1," & Port & ";Initial Catalog=actconvert;User ID=sa;Password=actconvert;Encrypt=False"
+            ActConverter.My.MySettings.Default("actconvertConnectionString") = ToTestPort(ActConverter.My.MySettings.Default.actconvertConnectionString)
             If stubProcess IsNot Nothing OrElse PortOpen() Then Return
             Dim root As String = RepoRoot()
             Dim db As String = Path.Combine(Path.GetTempPath(), "actconvert-tests.db")
