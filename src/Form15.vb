@@ -82,14 +82,14 @@ Public Class Form15
                                     ' NO column must equal row index plus one for keys to land on
                                     ' the right item.
                                     Iselrow = CInt(Trim(Cget_month)) - 1
-                                    DataGridView1.Item(2, Iselrow).Value = Cget(1)
+                                    DataGridView1.Item(2, Iselrow).Value = Cget(Cget.Length - 3)
                                     ' Any stored text other than "True" loads as descending.
-                                    If Cget(2) = "True" Then
-                                        DataGridView1.Item(3, Iselrow).Value = Cget(2)
+                                    If Cget(Cget.Length - 2) = "True" Then
+                                        DataGridView1.Item(3, Iselrow).Value = Cget(Cget.Length - 2)
                                     Else
                                         DataGridView1.Item(3, Iselrow).Value = False
                                     End If
-                                    DataGridView1.Item(4, Iselrow).Value = Cget(3)
+                                    DataGridView1.Item(4, Iselrow).Value = Cget(Cget.Length - 1)
 
                                 End If
 
