@@ -296,7 +296,7 @@ Public Class Form16
             Case "6"
                 MessageBox.Show("最終行のＡＮＤは選択出来ません")
                 DataGridView1.Focus()
-                DataGridView1.CurrentCell = DataGridView1.Rows(seti).Cells(0)
+                DataGridView1.CurrentCell = DataGridView1.Rows(sum_i - 1).Cells(0)
 
             Case "7"
                 MessageBox.Show("行間に空白行は許されません")
@@ -434,7 +434,7 @@ Public Class Form16
                     DataGridView1.Item(6, e.RowIndex).Value = "1" 'EDIT
                 End If
             Case "5" ' AND
-                If DataGridView1.Item(5, e.RowIndex).Value <> katt_ord Then
+                If DataGridView1.Item(5, e.RowIndex).FormattedValue.ToString <> katt_ord Then
                     DataGridView1.Item(6, e.RowIndex).Value = "1" 'EDIT
                 End If
         End Select
