@@ -555,7 +555,7 @@ Public Class Form17
                 End If
             Case "5" '  AND
 
-                If DataGridView1.Item(5, e.RowIndex).Value <> cbc_no Then
+                If CBool(DataGridView1.Item(5, e.RowIndex).Value) <> CBool(e.FormattedValue) Then
 
                     DataGridView1.Item(6, e.RowIndex).Value = "1"
                 End If
