@@ -106,17 +106,17 @@ Public Class Form18
                                     ' Stored fields are positional: item 1, operator, item 2,
                                     ' manual input and, for conditions only, the AND flag, joined
                                     ' by commas in Button3.
-                                    ArrayCvaCondition = CvaAfterData.Split(SplitComma)
+                                    ArrayCvaCondition = CvaAfterData.Split(SplitComma, 4)
                                     ' Column 30 maps to grid row 0, so a stored entry's position
                                     ' is its row number.
                                     DataGridView1.Item(1, I1 - 30).Value = ArrayCvaCondition(0)
                                     DataGridView1.Item(2, I1 - 30).Value = ArrayCvaCondition(1)
                                     DataGridView1.Item(3, I1 - 30).Value = ArrayCvaCondition(2)
-                                    DataGridView1.Item(4, I1 - 30).Value = ArrayCvaCondition(3)
+                                    DataGridView1.Item(4, I1 - 30).Value = ArrayCvaCondition(3).Substring(0, ArrayCvaCondition(3).LastIndexOf(","c))
                                     ' The AND flag was saved by joining the checkbox value as
                                     ' text, so only the exact text "True" restores a tick; "False"
                                     ' or an empty field leaves it off.
-                                    If ArrayCvaCondition(4) = "True" Then
+                                    If ArrayCvaCondition(3).Substring(ArrayCvaCondition(3).LastIndexOf(","c) + 1) = "True" Then
                                         DataGridView1.Item(5, I1 - 30).Value = True
                                     Else
                                         DataGridView1.Item(5, I1 - 30).Value = False
@@ -134,7 +134,7 @@ Public Class Form18
                                     '編集設定をセット
 
                                     CvaAfterData = CStr(Form3.Ocnv_cva_tblDataGridView.Item(I1, 0).Value) '比較データ
-                                    ArrayCvaCondition = CvaAfterData.Split(SplitComma)
+                                    ArrayCvaCondition = CvaAfterData.Split(SplitComma, 4)
                                     DataGridView2.Item(1, I1 - 40).Value = ArrayCvaCondition(0)
                                     DataGridView2.Item(2, I1 - 40).Value = ArrayCvaCondition(1)
                                     DataGridView2.Item(3, I1 - 40).Value = ArrayCvaCondition(2)
@@ -548,7 +548,7 @@ Public Class Form18
                     DataGridView1.Item(6, e.RowIndex).Value = "1"
                 End If
             Case "5"
-                If DataGridView1.Item(5, e.RowIndex).Value <> fv Then
+                If DataGridView1.Item(5, e.RowIndex).FormattedValue.ToString <> fv Then
                     DataGridView1.Item(6, e.RowIndex).Value = "1"
                 End If
         End Select
