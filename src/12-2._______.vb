@@ -396,14 +396,14 @@ Partial Public Class Form4
 
                 If i = 0 Then
                     ' The header must carry the eight names Button5 writes.
-                    If dr.GetString(0) = "比較項目１" _
-                     And dr.GetString(1) = "演算子" _
-                     And dr.GetString(2) = "比較項目２" _
-                     And dr.GetString(3) = "（手入力）" _
-                     And dr.GetString(4) = "計算項目１" _
-                     And dr.GetString(5) = "計算演算子" _
-                     And dr.GetString(6) = "計算（代入）項目２" _
-                     And dr.GetString(7) = "計算（手入力）" Then
+                    If dr.GetValue(0).ToString() = "比較項目１" _
+                     And dr.GetValue(1).ToString() = "演算子" _
+                     And dr.GetValue(2).ToString() = "比較項目２" _
+                     And dr.GetValue(3).ToString() = "（手入力）" _
+                     And dr.GetValue(4).ToString() = "計算項目１" _
+                     And dr.GetValue(5).ToString() = "計算演算子" _
+                     And dr.GetValue(6).ToString() = "計算（代入）項目２" _
+                     And dr.GetValue(7).ToString() = "計算（手入力）" Then
                     Else
                         sw = "1"
                         strm.WriteLine("分岐処理インポート用Ｅｘｃｅｌファイルでは有りません。ヘッダーフォーマットエラー")

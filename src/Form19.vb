@@ -42,7 +42,7 @@ Public Class Form19
     ''' Builds the columns for the process chosen in cell (0, 0). With syori "2" it first restores
     ''' that choice and the row values from the saved text in Cal_wayTextBox. Columns are only ever
     ''' appended, so every index used elsewhere (2 to 9) assumes this runs once. Hiding the 作成
-    ''' button column before the checks below is what stops a second click from appending another
+    ''' button column once a process is chosen is what stops a second click from appending another
     ''' set.
     ''' </summary>
     Private Sub gridmake(ByVal syori As String)
@@ -86,11 +86,6 @@ Public Class Form19
             End If
         End If
 
-        '式エリア作成ボタン列を非表示
-        DataGridView1.Columns(1).Visible = False
-
-        '処理選択列リードオンリー
-        DataGridView1.Columns(0).ReadOnly = True
         If IsDBNull(DataGridView1.Item(0, 0).Value) Then
             Exit Sub
         Else
@@ -99,6 +94,11 @@ Public Class Form19
             If DataGridView1.Item(0, 0).Value = "" Then
                 Exit Sub
             Else
+                '式エリア作成ボタン列を非表示
+                DataGridView1.Columns(1).Visible = False
+
+                '処理選択列リードオンリー
+                DataGridView1.Columns(0).ReadOnly = True
                 '処理ボックス選択事項によるリードオンリー他設定
                 Select Case DataGridView1.Item(0, 0).Value
                     '分岐処理コンボをクリックされたとき
@@ -273,7 +273,7 @@ Public Class Form19
                                 End If
                             Next i
                         Case "固定値代入"
-                            DataGridView1.Item(2, 0).Value = term(2)
+                            DataGridView1.Item(2, 0).Value = cal_way.Split(c, 3)(2)
                     End Select
                 End If
             Case Else
@@ -750,7 +750,7 @@ Public Class Form19
             Case "24"
                 MessageBox.Show("Like演算子で使用できるのは*だけです")
                 DataGridView1.Focus()
-                DataGridView1.CurrentCell = DataGridView1.Rows(k - 1).Cells(4)
+                DataGridView1.CurrentCell = DataGridView1.Rows(k - 1).Cells(5)
             Case "26"
                 MessageBox.Show("処理は、必須選択です")
                 DataGridView1.Focus()
@@ -766,11 +766,11 @@ Public Class Form19
             Case "31"
                 MessageBox.Show("手入力でカンマは使用できません")
                 DataGridView1.Focus()
-                DataGridView1.CurrentCell = DataGridView1.Rows(k - 1).Cells(4)
+                DataGridView1.CurrentCell = DataGridView1.Rows(k - 1).Cells(5)
             Case "32"
                 MessageBox.Show("手入力でカンマは使用できません")
                 DataGridView1.Focus()
-                DataGridView1.CurrentCell = DataGridView1.Rows(k - 1).Cells(7)
+                DataGridView1.CurrentCell = DataGridView1.Rows(k - 1).Cells(8)
             Case ""
                 Dim aso As Integer
 
@@ -1403,13 +1403,13 @@ Public Class Form19
 
                 If i = 0 Then
                     ' The header must match the seven names Button9 writes.
-                    If dr.GetString(0) = "比較項目１" _
-                     And dr.GetString(1) = "演算子" _
-                    And dr.GetString(2) = "比較項目２" _
-                     And dr.GetString(3) = "（手入力）" _
-                      And dr.GetString(4) = "計算演算子" _
-                        And dr.GetString(5) = "計算（代入）項目" _
-                     And dr.GetString(6) = "計算（手入力）" Then
+                    If dr.GetValue(0).ToString() = "比較項目１" _
+                     And dr.GetValue(1).ToString() = "演算子" _
+                    And dr.GetValue(2).ToString() = "比較項目２" _
+                     And dr.GetValue(3).ToString() = "（手入力）" _
+                      And dr.GetValue(4).ToString() = "計算演算子" _
+                        And dr.GetValue(5).ToString() = "計算（代入）項目" _
+                     And dr.GetValue(6).ToString() = "計算（手入力）" Then
                     Else
                         sw = "1"
                         strm.WriteLine("アフター分岐処理インポート用Ｅｘｃｅｌファイルでは有りません。ヘッダーフォーマットエラー")

@@ -172,7 +172,7 @@ Ends:
                     '固定値代入
                     Case "4"
                         For Each dr In ActconvertDataSet.Tables("temp_tbl3").Rows
-                            dr(col) = HCHAR(dr(col) & "", term(2))
+                            dr(col) = HCHAR(dr(col) & "", Ocnv_cva_edt_tblDataGridView.Item(4, i).Value.Split(c, 3)(2))
                         Next
                 End Select
             End If
