@@ -691,7 +691,7 @@ Partial Public Class Form4
             Case "24"
                 MessageBox.Show("Like演算子で使用できるのは*だけです")
                 DataGridView1.Focus()
-                DataGridView1.CurrentCell = DataGridView1.Rows(rey - 1).Cells(4)
+                DataGridView1.CurrentCell = DataGridView1.Rows(rey - 1).Cells(5)
             Case "25"
                 MessageBox.Show("キーは、必須選択です")
                 DataGridView1.Focus()
@@ -719,11 +719,11 @@ Partial Public Class Form4
             Case "31"
                 MessageBox.Show("手入力でカンマは使用できません")
                 DataGridView1.Focus()
-                DataGridView1.CurrentCell = DataGridView1.Rows(rey - 1).Cells(4)
+                DataGridView1.CurrentCell = DataGridView1.Rows(rey - 1).Cells(5)
             Case "32"
                 MessageBox.Show("手入力でカンマは使用できません")
                 DataGridView1.Focus()
-                DataGridView1.CurrentCell = DataGridView1.Rows(rey - 1).Cells(8)
+                DataGridView1.CurrentCell = DataGridView1.Rows(rey - 1).Cells(9)
             Case "33"
                 MessageBox.Show("除算時、手入力は数値項目で０以外でなければいけません")
                 DataGridView1.Focus()
@@ -816,7 +816,7 @@ Partial Public Class Form4
                         End If
                         ' The operator is stored as its displayed text, e.g. "÷".
                         rowItem.Item(5) = DataGridView1.Item(3, 0).Value
-                        If DataGridView1.Item(4, 0).Value = String.Empty Then
+                        If IsDBNull(DataGridView1.Item(4, 0).Value) OrElse DataGridView1.Item(4, 0).Value = String.Empty Then
                             rowItem.Item(6) = ""
                         Else
                             rowItem.Item(6) = CInt(Trim(DataGridView1.Item(4, 0).Value.Substring(0, 4)))
@@ -838,19 +838,19 @@ Partial Public Class Form4
                                 rowItem.Item(4) = CInt(Trim(DataGridView1.Item(2, i).Value.Substring(0, 4)))
                             End If
                             rowItem.Item(5) = DataGridView1.Item(3, i).Value
-                            If DataGridView1.Item(4, i).Value = String.Empty Then
+                            If IsDBNull(DataGridView1.Item(4, i).Value) OrElse DataGridView1.Item(4, i).Value = String.Empty Then
                                 rowItem.Item(6) = ""
                             Else
                                 rowItem.Item(6) = CInt(Trim(DataGridView1.Item(4, i).Value.Substring(0, 4)))
                             End If
                             rowItem.Item(7) = DataGridView1.Item(5, i).Value
-                            If DataGridView1.Item(6, i).Value = String.Empty Then
+                            If IsDBNull(DataGridView1.Item(6, i).Value) OrElse DataGridView1.Item(6, i).Value = String.Empty Then
                                 rowItem.Item(8) = ""
                             Else
                                 rowItem.Item(8) = CInt(Trim(DataGridView1.Item(6, i).Value.Substring(0, 4)))
                             End If
                             rowItem.Item(9) = DataGridView1.Item(7, i).Value
-                            If DataGridView1.Item(8, i).Value = String.Empty Then
+                            If IsDBNull(DataGridView1.Item(8, i).Value) OrElse DataGridView1.Item(8, i).Value = String.Empty Then
                                 rowItem.Item(10) = ""
                             Else
                                 rowItem.Item(10) = CInt(Trim(DataGridView1.Item(8, i).Value.Substring(0, 4)))
