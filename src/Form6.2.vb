@@ -55,6 +55,7 @@ Partial Public Class Form6
         cmdocnvcal.Parameters.AddWithValue("@o_position_no", CStr(k))
         r = cmdocnvcal.ExecuteReader
 
+        Try
         While r.Read
             Select Case r(2) '###20060407###
                 ' Total: adds up column r(5) over the temp_tbl rows that share the current row's
@@ -71,7 +72,7 @@ Partial Public Class Form6
                         '-----------------------追加する文字列取得の為---------------------------------
                         Dim sepalator5() As Char = {","c}
                         Dim selection5() As String
-                        Dim columnindex_int4 As Integer = 0
+                        Dim columnindex_int4 As Integer = -1
                         Dim columnindex_str4 As String = ""
                         Dim srchstr5 As String = ""
                         Dim pattern2() As String = {" "}
@@ -85,11 +86,11 @@ Partial Public Class Form6
                         ' A, B.
                         srchstr5 = DataGridView1.DataSource.DefaultView.sort.ToString()
                         srchstr5 = srchstr5.Replace("ASC", "")
-                        srchstr5 = srchstr5.Replace("DSC", "")
+                        srchstr5 = srchstr5.Replace("DESC", "")
                         srchstr5 = srchstr5.Replace(" ", "")
                         selection5 = srchstr5.Split(sepalator5)
                         ' Finds the key column's position in the sort list. If the column is not
-                        ' in the sort, the position stays 0.
+                        ' in the sort, the position stays -1.
                         columnindex_str4 = CStr(DataGridView1.Columns(CInt(k)).Name)
                         For int2 = 0 To selection5.Length - 1 '###20060418###
                             If columnindex_str4 = selection5(int2) Then
@@ -113,22 +114,21 @@ Partial Public Class Form6
                                 ' Text columns are quoted in the filter. Other types are written
                                 ' bare, in their plain string form.
                                 If ActconvertDataSet.Tables("temp_tbl").Columns.Item(l).DataType.ToString = "System.String" Then
-                                    srchstr = selection5(int2) & "=" & "'" & DataGridView1.Item(l, row_idx).Value & "'"
+                                    srchstr = filterterm(selection5(int2), DataGridView1.Item(l, row_idx).Value, True)
                                 Else
-                                    srchstr = selection5(int2) & "=" & DataGridView1.Item(l, row_idx).Value
+                                    srchstr = filterterm(selection5(int2), DataGridView1.Item(l, row_idx).Value, False)
                                 End If
                             Else
                                 If ActconvertDataSet.Tables("temp_tbl").Columns.Item(l).DataType.ToString = "System.String" Then
-                                    srchstr = srchstr & " AND " & selection5(int2) & "=" & " '" & DataGridView1.Item(l, row_idx).Value & "'"
+                                    srchstr = srchstr & " AND " & filterterm(selection5(int2), DataGridView1.Item(l, row_idx).Value, True)
                                 Else
-                                    srchstr = srchstr & " AND " & selection5(int2) & "=" & DataGridView1.Item(l, row_idx).Value
+                                    srchstr = srchstr & " AND " & filterterm(selection5(int2), DataGridView1.Item(l, row_idx).Value, False)
                                 End If
                             End If
                         Next
-                        ' When the key column is the first sort column, or is not in the sort at
-                        ' all, the filter is dropped. The total then runs over every current row
-                        ' of temp_tbl.
-                        If columnindex_int4 = 0 Then
+                        ' When the key column is not in the sort at all, the filter is dropped.
+                        ' The total then runs over every current row of temp_tbl.
+                        If columnindex_int4 = -1 Then
                             '1個の場合
                             srchstr = ""
                         Else
@@ -304,7 +304,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -383,7 +383,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -467,7 +467,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -539,7 +539,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -622,7 +622,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -694,7 +694,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -777,7 +777,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -849,7 +849,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -932,7 +932,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -1004,7 +1004,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -1087,7 +1087,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -1159,7 +1159,7 @@ Partial Public Class Form6
                                                         ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                         chr_r2 = ocnvcolumn
                                                     Else
-                                                        If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                        If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                             ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                             chr_r2 = ocnvcolumn
                                                         Else
@@ -1236,7 +1236,7 @@ Partial Public Class Form6
                                                 ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / CDbl(Trim(r(11)))
                                                 chr_r2 = ocnvcolumn
                                             Else
-                                                If Not IsDBNull(DataGridView1.Item(l, rowidx2).Value) Then
+                                                If Not IsDBNull(DataGridView1.Item(n, rowidx2).Value) Then
                                                     ocnvcolumn = DataGridView1.Item(m, rowidx2).Value / DataGridView1.Item(n, rowidx2).Value
                                                     chr_r2 = ocnvcolumn
                                                 Else
@@ -1296,10 +1296,10 @@ Partial Public Class Form6
                     ' These arrays are indexed by JapaneseCalendar.GetEra minus 1, so their
                     ' entries must stay in era order. An era number past the last entry throws
                     ' inside the Try and gives ***ERR***.
-                    Dim gengoStr() As String = {"明治", "大正", "昭和", "平成"}
-                    Dim gengoStr1() As String = {"明", "大", "昭", "平"}
-                    Dim gengoStr2() As String = {"M", "T", "S", "H"}
-                    Dim gengoStr3() As String = {"m", "t", "s", "h"}
+                    Dim gengoStr() As String = {"明治", "大正", "昭和", "平成", "令和"}
+                    Dim gengoStr1() As String = {"明", "大", "昭", "平", "令"}
+                    Dim gengoStr2() As String = {"M", "T", "S", "H", "R"}
+                    Dim gengoStr3() As String = {"m", "t", "s", "h", "r"}
 
                     k = CInt(r(4)) - 1
 
@@ -1307,6 +1307,7 @@ Partial Public Class Form6
                     ' front, otherwise "20", and spaces become zeros. Example: "990131" gives
                     ' "19990131" and "050131" gives "20050131". The test is a string comparison,
                     ' so "50" itself maps to 2050.
+                    Try
                     If DataGridView1.Item(k, rowidx2).Value.Length = 6 Then
 
                         If DataGridView1.Item(k, rowidx2).Value.substring(0, 2) > "50" Then
@@ -1318,7 +1319,6 @@ Partial Public Class Form6
                         tmpLastDateStr = DataGridView1.Item(k, rowidx2).Value
                     End If
 
-                    Try
                         ' Text that IsDate accepts is parsed directly. Other text is read as an
                         ' eight-digit yyyymmdd number.
                         If Not IsDate(tmpLastDateStr) Then
@@ -1515,7 +1515,7 @@ Partial Public Class Form6
                     Dim srchstr4 As String = "" '###20060418###
                     sortstr = DataGridView1.DataSource.DefaultView.sort.ToString        '###20060518
                     sortstr = sortstr.Replace("ASC", "") '###20060518
-                    sortstr = sortstr.Replace("DSC", "") '###20060518
+                    sortstr = sortstr.Replace("DESC", "") '###20060518
                     sortstr = sortstr.Replace(" ", "") '###20060518           
                     selection4_6 = sortstr.Split(sep4)              '###20060518
                     selection4_6_str = CStr(DataGridView1.Columns(CInt(k)).Name) '###20060518
@@ -1532,15 +1532,15 @@ Partial Public Class Form6
                         l = CInt(selection4_6(i).Remove(0, 4))  '###20060518
                         If i = 0 Then          '###20060518
                             If ActconvertDataSet.Tables("temp_tbl").Columns.Item(l).DataType.ToString = "System.String" Then
-                                srchstr4 = selection4_6(i) & "=" & "'" & DataGridView1.Item(l, row_idx).Value & "'"
+                                srchstr4 = filterterm(selection4_6(i), DataGridView1.Item(l, row_idx).Value, True)
                             Else
-                                srchstr4 = selection4_6(i) & "=" & DataGridView1.Item(l, row_idx).Value '###20060518
+                                srchstr4 = filterterm(selection4_6(i), DataGridView1.Item(l, row_idx).Value, False) '###20060518
                             End If
                         Else                                  '###20060518
                             If ActconvertDataSet.Tables("temp_tbl").Columns.Item(l).DataType.ToString = "System.String" Then
-                                srchstr4 = srchstr4 & " AND " & selection4_6(i) & "=" & " '" & DataGridView1.Item(l, row_idx).Value & "'"
+                                srchstr4 = srchstr4 & " AND " & filterterm(selection4_6(i), DataGridView1.Item(l, row_idx).Value, True)
                             Else
-                                srchstr4 = srchstr4 & " AND " & selection4_6(i) & "=" & DataGridView1.Item(l, row_idx).Value '###20060518
+                                srchstr4 = srchstr4 & " AND " & filterterm(selection4_6(i), DataGridView1.Item(l, row_idx).Value, False) '###20060518
                             End If
                         End If                                '###20060518
                     Next   '###20060518
@@ -1650,7 +1650,20 @@ Partial Public Class Form6
                     chr_r = chr_r2 '20060725
             End Select
         End While
-        r.Close()
+        Finally
+            r.Close()
+        End Try
         Return chr_r
+    End Function
+
+    ' Builds one row filter term. A null cell matches with IS NULL, and text is quoted.
+    Private Function filterterm(ByVal colname As String, ByVal cellvalue As Object, ByVal quoted As Boolean) As String
+        If cellvalue Is Nothing OrElse IsDBNull(cellvalue) Then
+            Return colname & " IS NULL"
+        End If
+        If quoted Then
+            Return colname & "=" & "'" & CStr(cellvalue).Replace("'", "''") & "'"
+        End If
+        Return colname & "=" & CStr(cellvalue)
     End Function
 End Class
