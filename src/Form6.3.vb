@@ -259,7 +259,7 @@ endchk:
                     ' give a 1-based item number, so "0003" means column item2.
                     dat(ent, lop) = Trim(list(lop).Substring(0, 4))
                 Else
-                    dat(ent, lop) = list(lop)
+                    dat(ent, lop) = list(list.Length - 4 + lop)
                 End If
             Next
             i = i + 1
@@ -386,7 +386,7 @@ endchk:
                 Else
                     dmy1 = dat(i, 3)
                 End If
-                dljyo = dljyo & " " & "'" & dmy1 & "'"
+                dljyo = dljyo & " " & "'" & dmy1.Replace("'", "''") & "'"
             Else
                 dljyo = dljyo & " item" & CInt(dat(i, 2)) - 1
             End If
@@ -552,7 +552,7 @@ endchk:
                     Else
                         dmy1 = dat2(i, 3)
                     End If
-                    dljyo = dljyo & " " & "'" & dmy1 & "'"
+                    dljyo = dljyo & " " & "'" & dmy1.Replace("'", "''") & "'"
                 Else
                     dljyo = dljyo & " item" & CInt(dat2(i, 2)) - 1
                 End If
