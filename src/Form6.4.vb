@@ -50,7 +50,7 @@ Partial Public Class Form6
             aft_str = Ocnv_cva_tblDataGridView.Item(ocnv_fl_cnt, 0).Value
             ' Rule fields are: target column, operator, source column or empty, and literal value.
             ' Fields 0 and 2 need at least four characters for Substring.
-            aft_str_arry = aft_str.Split(delimit_arry)
+            aft_str_arry = aft_str.Split(delimit_arry, 4)
             For ocnv_arry_cnt = 0 To 3
 
                 Select Case ocnv_arry_cnt
@@ -90,7 +90,7 @@ Partial Public Class Form6
         '条件辞書
         For ocnv_idx_cnt = 0 To ocnv_arry_st - 1
             aft_str = Ocnv_cva_tblDataGridView.Item(ocnv_fl_cnt, 0).Value
-            aft_str_arry = aft_str.Split(delimit_arry)
+            aft_str_arry = aft_str.Split(delimit_arry, 4)
             For ocnv_arry_cnt = 0 To 4
 
                 Select Case ocnv_arry_cnt
@@ -127,11 +127,11 @@ Partial Public Class Form6
                             inst_sel_arry(ocnv_idx_cnt, ocnv_arry_cnt) = Trim(aft_str_arry(ocnv_arry_cnt).Substring(0, 4))
                         End If
                     Case 3
-                        inst_sel_arry(ocnv_idx_cnt, ocnv_arry_cnt) = aft_str_arry(ocnv_arry_cnt)
+                        inst_sel_arry(ocnv_idx_cnt, ocnv_arry_cnt) = aft_str_arry(3).Substring(0, aft_str_arry(3).LastIndexOf(","c))
                     Case 4
                         ' "True" chains this condition to the next one with AND. Any other value
                         ' ends the group, so "or" is never written into a filter.
-                        If aft_str_arry(4) = "True" Then
+                        If aft_str_arry(3).Substring(aft_str_arry(3).LastIndexOf(","c) + 1) = "True" Then
                             inst_sel_arry(ocnv_idx_cnt, ocnv_arry_cnt) = "AND"
                         Else
                             inst_sel_arry(ocnv_idx_cnt, ocnv_arry_cnt) = "or"
@@ -162,7 +162,7 @@ Partial Public Class Form6
                     Else
                         SpecialRecordName = inst_sel_arry(ocnv_fl_cnt, 3)
                     End If
-                    cva_st_flst = cva_st_flst & " '" & SpecialRecordName & "'"
+                    cva_st_flst = cva_st_flst & " '" & SpecialRecordName.Replace("'", "''") & "'"
                 Else
                     cva_st_flst = cva_st_flst & " " & "item" & CInt(inst_sel_arry(ocnv_fl_cnt, 2)) - 1
                 End If
