@@ -154,6 +154,7 @@ Partial Public Class Form6
         End If
         'オープン時に指定した文字コードで書き込まれる  
         ofs = New StreamWriter(SaveFileDialog1.FileName, False, sc2)
+        Try
         '印字処理テーブルを基に、該当データの有無をチェック
         If pshd_cnt > 0 Then
             'out_r=0（ヘッダー固定項目）が存在する場合のみ実施
@@ -239,6 +240,7 @@ Partial Public Class Form6
             o_file_length = 20
             ToolStripProgressBar1.Value = o_file_length
         End If
+        If ActconvertDataSet.Tables.Contains("temp_tbl") Then ActconvertDataSet.Tables.Remove("temp_tbl")
         ActconvertDataSet.Tables.Add(temp_tbl)
         i_nefn = Trim(Siege_char_iTextBox.Text)
         DataGridView1.AutoGenerateColumns = True
@@ -286,9 +288,11 @@ Partial Public Class Form6
             temp_tbl3.Columns.Add(v_tblDataColumn)
         Next
 
+        If ActconvertDataSet.Tables.Contains("temp_tbl2") Then ActconvertDataSet.Tables.Remove("temp_tbl2")
         ActconvertDataSet.Tables.Add(temp_tbl2)
         DataGridView2.AutoGenerateColumns = True
         DataGridView2.DataSource = ActconvertDataSet.Tables("temp_tbl2")
+        If ActconvertDataSet.Tables.Contains("temp_tbl3") Then ActconvertDataSet.Tables.Remove("temp_tbl3")
         ActconvertDataSet.Tables.Add(temp_tbl3)
         DataGridView3.AutoGenerateColumns = True
         DataGridView3.DataSource = ActconvertDataSet.Tables("temp_tbl3")
@@ -781,7 +785,11 @@ Partial Public Class Form6
         End If
 
         'ファイルを閉じる  
-        ofs.Close()
+        Finally
+            ofs.Close()
+            ifs.Close()
+            If conn IsNot Nothing Then conn.Close()
+        End Try
         'プログレスバーのデータ部の表示件数算出用データ
         If CheckBox1.Checked = False Then
             o_file_length = 100000
