@@ -175,4 +175,34 @@ Public Class ConversionTests
         Assert.Equal(ConvertedLines(1), File.ReadAllLines(output, Text.Encoding.UTF8))
     End Sub
 
+    <Fact>
+    Public Sub CalculationRulesTotalBySortKeyAndWriteReiwaDates()
+        SeedPattern("CV7")
+        ' コード is the only sort key. Output 1 totals 数量 over the rows sharing it (cal_way 1),
+        ' output 3 writes input 3 as an era date (cal_way 5).
+        Sql("UPDATE icnv_tbl SET sum_sort_key = @p1, priority_order = @p2, sort_order = @p1 WHERE patern_id = @p0 AND i_position_no = 1", "CV7", True, "1")
+        Dim inputItems As New actconvertDataSetTableAdapters.icnv_tblTableAdapter
+        inputItems.Insert("CV7", 3, 3, "日付", False, False, Nothing, False)
+        Sql("UPDATE ocnv_tbl SET i_position_no = NULL WHERE patern_id = @p0 AND o_position_no = 1", "CV7")
+        Dim outputItems As New actconvertDataSetTableAdapters.ocnv_tblTableAdapter
+        outputItems.Insert("CV7", 3, 3, "日付", Nothing)
+        Dim rule As String = "INSERT INTO ocnv_cal_tbl2 (patern_id, o_position_no, cal_way, no, cal_area1, cal_area2) VALUES (@p0, @p1, @p2, 1, @p3, @p4)"
+        Sql(rule, "CV7", 1, 1, "1", "2")
+        Sql(rule, "CV7", 3, 5, "3", "和暦---Gyy/mm/dd")
+        Dim input As String = Path.Combine(Path.GetTempPath(), "cv7-in.csv")
+        File.WriteAllLines(input, {"code,qty,date", "B,5,20190501", "A,10,20200115", "A,20,20200116"})
+        Dim output As String = Path.Combine(Path.GetTempPath(), "cv7-out.csv")
+        File.Delete(output)
+        RunUi(Sub()
+                  Forms.Form6.Patern_idTextBox.Text = "CV7"
+                  Forms.Form6.Show()
+                  Forms.Form6.OpenFileDialog1.FileName = input
+                  Forms.Form6.Label9.Text = input
+                  Forms.Form6.SaveFileDialog1.FileName = output
+                  Forms.Form6.Label11.Text = output
+                  Forms.Form6.Button4.PerformClick()
+              End Sub)
+        Assert.Equal(New String() {"数量,コード,日付", "30,A,R2/01/15", "30,A,R2/01/16", "5,B,R1/05/01"}, File.ReadAllLines(output, Text.Encoding.UTF8))
+    End Sub
+
 End Class
