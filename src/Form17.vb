@@ -555,7 +555,7 @@ Public Class Form17
                 End If
             Case "5" '  AND
 
-                If CBool(DataGridView1.Item(5, e.RowIndex).Value) <> CBool(e.FormattedValue) Then
+                If DataGridView1.Item(5, e.RowIndex).FormattedValue.ToString <> cbc_no Then
 
                     DataGridView1.Item(6, e.RowIndex).Value = "1"
                 End If
