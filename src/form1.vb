@@ -57,7 +57,7 @@ Public Class form1
             Case """（ダブルコーテーション）"
                 str_siege_char_i = """"
             Case "'（シングルコーテーション）"
-                str_siege_char_i = " '"
+                str_siege_char_i = "'"
         End Select
 
         '変換コード名称に対応する変換コードをセットする
@@ -190,8 +190,10 @@ Public Class form1
             ' just after the last heading line.
             If head_posision_w >= 0 Then
                 data_posision_w = Form2.data_posision_fm2.Text - 1              '項目行数-1
+                ' A sample that ends before the data line reads it as empty, so no column is
+                ' marked numeric.
                 For j = 0 To data_posision_w - head_posision_w - 1              '見出し行数、項目行数から項目行数-1回数読み飛ばす
-                    str_w_dat = charrep(sr.ReadLine, str_sepa_char_i, str_siege_char_i)
+                    str_w_dat = charrep(sr.ReadLine & "", str_sepa_char_i, str_siege_char_i)
                 Next
                 '項目１行目を１項目づつ配列に格納してデータグリッドに追記
                 Select Case str_sepa_char_i
@@ -203,9 +205,8 @@ Public Class form1
                         SplitS = str_w_dat.Split(Split_char_s)
                 End Select
 
-                ' The data line indexes the rows made from the heading, so it must not have more
-                ' fields than the heading line.
-                For j = 0 To SplitS.Length - 1
+                ' Fields of the data line beyond the rows made from the heading are not looked at.
+                For j = 0 To Math.Min(SplitS.Length, DataGridView1.RowCount) - 1
                     'ESCAPE文字を削除する
                     ws_posision = SplitS(j).TrimStart(CType(str_siege_char_i, Char))   'ESCAPE文字を先頭から削除(先頭から２バイト文字が続き先頭が文字化けする)
                     ws_posision = ws_posision.TrimEnd(CType(str_siege_char_i, Char))     'ESCAPE文字を末尾から削除(末続から２バイト文字が続き末尾が文字化けする)

@@ -62,6 +62,36 @@ Public Class WizardTests
         Return Forms.Form3
     End Function
 
+    '''<summary>
+    ''' form1 as 次へ opens it: item rows from the sample's heading line, numeric marks from its data
+    ''' line. Quoted names lose their quotes, and a data line that is missing or has more fields loads too.
+    '''</summary>
+    <Fact>
+    Public Sub SampleFileGivesTheItemRows()
+        Dim shown As New List(Of String)
+        RunUi(Sub()
+                  Forms.main.ToolStripMenuItem2.PerformClick()
+                  Forms.Form5.Patern_idTextBox.Text = "WZ4"
+                  Forms.Form5.Button1.PerformClick()
+                  Pump()
+                  Forms.Form2.sepa_char_i_fm2.SelectedIndex = 0
+                  Forms.Form2.head_posision_fm2.Text = "1"
+                  Forms.Form2.data_posision_fm2.Text = "2"
+                  For Each lines As String() In {New String() {"'code','name','qty'", "'A1','x,y',10"}, New String() {"code,name,qty", "A1,x,10,5"}, New String() {"code,name,qty"}}
+                      Forms.Form2.siege_char_i_fm2.SelectedIndex = If(lines(0).StartsWith("'"), 2, 0)
+                      Forms.Form2.OpenFileDialog1.FileName = Path.Combine(Path.GetTempPath(), "wizard-sample" & shown.Count & ".csv")
+                      File.WriteAllLines(Forms.Form2.OpenFileDialog1.FileName, lines)
+                      Forms.form1.Show()
+                      Pump()
+                      Dim grid As DataGridView = Forms.form1.DataGridView1
+                      shown.Add(Forms.form1.Siege_char_iTextBox.Text & String.Join("", grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) "|" & r.Cells(1).Value & "=" & r.Cells(2).Value)))
+                      Forms.form1.Close()
+                      Pump()
+                  Next
+              End Sub)
+        Assert.Equal(New String() {"'|code=0|name=0|qty=1", "|code=0|name=0|qty=1", "|code=0|name=0|qty=0"}, shown.ToArray())
+    End Sub
+
     <Fact>
     Public Sub NewPatternIsSavedInAllFiveTables()
         DeletePattern("WZ1")
