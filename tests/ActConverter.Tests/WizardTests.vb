@@ -62,10 +62,11 @@ Public Class WizardTests
         Return Forms.Form3
     End Function
 
-    '''<summary>
+    ''' <summary>
     ''' form1 as 次へ opens it: item rows from the sample's heading line, numeric marks from its data
-    ''' line. Quoted names lose their quotes, and a data line that is missing or has more fields loads too.
-    '''</summary>
+    ''' line. Quoted names lose their quotes, and a data line that is missing or has more fields
+    ''' loads too.
+    ''' </summary>
     <Fact>
     Public Sub SampleFileGivesTheItemRows()
         Dim shown As New List(Of String)
